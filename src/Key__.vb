@@ -4,12 +4,12 @@ Public Class Key入力
 
     Public Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
-            ' A box that fails to convert leaves the earlier keys already overwritten with new
-            ' values.
-            key00 = CLng(TextBox1.Text)
-            key01 = CLng(TextBox2.Text)
-            key02 = CLng(TextBox3.Text)
-            key03 = CLng(TextBox4.Text)
+            ' All four boxes are converted before any key changes.
+            Dim keys() As Long = {CLng(TextBox1.Text), CLng(TextBox2.Text), CLng(TextBox3.Text), CLng(TextBox4.Text)}
+            key00 = keys(0)
+            key01 = keys(1)
+            key02 = keys(2)
+            key03 = keys(3)
             ' Locking the boxes and Button1 marks the key as confirmed; only Button2 unlocks them.
             TextBox1.ReadOnly = True
             TextBox2.ReadOnly = True
