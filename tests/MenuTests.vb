@@ -60,6 +60,7 @@ Public Class MenuTests
         Using app As New Program()
             Dim window = app.Form.Form2Key入力
             app.Click("Key入力Button")
+            Program.WaitUntil(Function() app.Run(Function() Form.ActiveForm Is window))
             app.Run(Sub() app.Form.WindowState = FormWindowState.Minimized)
             Program.WaitUntil(Function() app.Run(Function() window.WindowState) = FormWindowState.Minimized)
             app.Run(Sub() app.Form.WindowState = FormWindowState.Maximized)

@@ -11,10 +11,12 @@ Public Class Program
     Implements IDisposable
 
     Public ReadOnly Form As Form1
+    Private ReadOnly ui As Thread
+    Private pending As IAsyncResult
 
     Public Sub New()
         Dim before = Application.OpenForms.OfType(Of Form1).ToList()
-        Dim ui As New Thread(Sub() GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}}))
+        ui = New Thread(Sub() GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}}))
         ui.IsBackground = True
         ui.Start()
         Form = WaitFor(Function() Application.OpenForms.OfType(Of Form1).FirstOrDefault(Function(f) Not before.Contains(f)))
@@ -48,7 +50,13 @@ Public Class Program
 
     ''' <summary>Like Run; where the work opens a modal dialog, returns without waiting for it.</summary>
     Public Sub Act(work As Action, opensDialog As Boolean)
-        If opensDialog Then Form.BeginInvoke(work) Else Form.Invoke(work)
+        If opensDialog Then pending = Form.BeginInvoke(work) Else Form.Invoke(work)
+    End Sub
+
+    ''' <summary>Waits until the work that opened the dialog has ended, as a user waits before the next step.</summary>
+    Private Sub Finish()
+        If Not pending.AsyncWaitHandle.WaitOne(10000) Then Throw New TimeoutException()
+        Form.EndInvoke(pending)
     End Sub
 
     Public Function Find(Of T As Control)(name As String, Optional owner As Control = Nothing) As T
@@ -75,7 +83,7 @@ Public Class Program
         Dim box = Dialog()
         Dim message = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
         box.Invoke(Sub() box.Controls.OfType(Of Button).Single(Function(b) b.Text = button).PerformClick())
-        WaitUntil(Function() Not box.Visible)
+        Finish()
         Return message
     End Function
 
@@ -86,7 +94,7 @@ Public Class Program
                        box.Controls.OfType(Of ComboBox).Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
                        CType(box.AcceptButton, Button).PerformClick()
                    End Sub)
-        WaitUntil(Function() Not box.Visible)
+        Finish()
     End Sub
 
     ''' <summary>Opens the key window if it is closed, types the four boxes and clicks Key確定.</summary>
@@ -109,7 +117,9 @@ Public Class Program
         End Set
     End Property
 
+    ''' <summary>Ends the program and waits for its thread: two programs at work at once can crash Mono.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         If Not Form.IsDisposed Then Run(Sub() Application.ExitThread())
+        If Not ui.Join(10000) Then Throw New TimeoutException()
     End Sub
 End Class
