@@ -108,7 +108,7 @@ Public Class Form1
         Application.Exit()
     End Sub
 
-    Public Sub control(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Resize
+    Public Sub Form1_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Resize
         If Me.WindowState = FormWindowState.Minimized Then
 
             Form2Key入力.WindowState = FormWindowState.Minimized
