@@ -72,29 +72,28 @@ Public Class Form1
             Exit Sub
         End If
 
-        Dim n As String
+        Dim n As Integer
         n = FreeFile()
         FileOpen(n, FileName, OpenMode.Output)
         PrintLine(n, RichTextBox1.Text)
         FileClose()
         RichTextBox1.Text = ""
         Button2.Enabled = True
-        'ステップ2 ファイル名をFileNameに入れる
     End Sub
 
     Private Sub 開くToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 開くToolStripMenuItem.Click
-        Dim FN1 As String
+        Dim FileName As String
         RichTextBox1.Text = ""
 
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            FN1 = OpenFileDialog1.FileName
+            FileName = OpenFileDialog1.FileName
         Else
             Exit Sub
         End If
 
         Dim n As Integer
         n = FreeFile()
-        FileOpen(n, FN1, OpenMode.Input)
+        FileOpen(n, FileName, OpenMode.Input)
         While Not EOF(n)
             Dim str As String = LineInput(n)
             RichTextBox1.Text = RichTextBox1.Text & str & vbCrLf
