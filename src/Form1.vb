@@ -12,13 +12,10 @@ Public Class Form1
         Dim α As Double
         Dim 暗号化バイナリー(α) As Char
         'array longer 型指定
-        Dim txt As String
-        txt = RichTextBox1.Text
-        暗号化バイナリー = txt.ToArray()
+        暗号化バイナリー = RichTextBox1.Text.ToArray()
         α = 暗号化バイナリー.Length
         If CheckBox1.Checked = True Then
-            Dim date1 As Date = Now
-            Dim Ymd As String = Format(date1, "yyyyMMddHHmmss")
+            Dim Ymd As String = Format(Now, "yyyyMMddHHmmss")
             IO.Directory.CreateDirectory("C:\暗号くん")
             Dim stmw As New IO.StreamWriter("c:\暗号くん\" & Ymd & ".txt", False, System.Text.Encoding.GetEncoding("shift_jis"))
             stmw.Write(RichTextBox1.Text)
