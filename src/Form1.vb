@@ -24,28 +24,28 @@ Public Class Form1
         変換(暗号化バイナリー, α)
         Button2.Enabled = False
     End Sub
-    Public Sub 変換(ByVal makearg As Object, ByVal n As Object)
+    Public Sub 変換(ByVal 文字 As Object, ByVal n As Object)
         Dim str As String
-        Dim tmp1 As String = ""
-        Dim tmp2 As Double
-        Dim tmp3(n) As Double
+        Dim 暗号文 As String = ""
+        Dim 桁数 As Double
+        Dim 数値(n) As Double
         Dim obj As New Class2
         Dim j As Double
 
         'データー変換
-        For j = 0 To UBound(makearg)
-            tmp3(j) = obj.暗号化(Asc(makearg(j)))
+        For j = 0 To UBound(文字)
+            数値(j) = obj.暗号化(Asc(文字(j)))
         Next
 
-        For j = 0 To UBound(makearg)
-            str = CStr(tmp3(j))
-            tmp2 = Len(str)
-            tmp1 = tmp1 & CStr(tmp2) & "#" & str
+        For j = 0 To UBound(文字)
+            str = CStr(数値(j))
+            桁数 = Len(str)
+            暗号文 = 暗号文 & CStr(桁数) & "#" & str
         Next
 
-        tmp1 = n & "%" & tmp1
+        暗号文 = n & "%" & 暗号文
 
-        RichTextBox1.Text = tmp1
+        RichTextBox1.Text = 暗号文
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
